@@ -5,62 +5,6 @@ Imports System.Runtime.InteropServices
 
 Namespace InDesign
 
-''' <summary>
-''' Only one member is declared, but GlyphForm reads whatever value the application returns. A value
-''' not listed here still arrives as its underlying Integer: Enum.IsDefined returns False, and a
-''' Select Case over the members falls through to Case Else.
-''' </summary>
-Public Enum idAlternateGlyphForms
-    idAllSolid = 1735746408
-End Enum
-
-''' <summary>
-''' Single-member enum used by the Kenten and Ruby overprint properties. Values read back that are
-''' not listed still come through as the raw Integer, so compare against idOverprint rather than
-''' assuming every value has a name.
-''' </summary>
-Public Enum idAdornmentOverprint
-    idOverprint = 1784961155
-End Enum
-
-''' <summary>
-''' Each member is sent to the application as its Integer value, so the numbers must stay exactly as
-''' written. Renaming a member is harmless, but changing a value makes the Capitalization property
-''' send something else.
-''' </summary>
-Public Enum idCapitalization
-    idCapNormal = 1667328110
-    idAllCaps = 1634091632
-    idSmallCaps = 1886548819
-    idAllSmallCaps = 1835756912
-End Enum
-
-''' <summary>
-''' These values go straight into the Position property, so they must match what the application
-''' accepts. Keep every number unchanged when editing or reordering members.
-''' </summary>
-Public Enum idPosition
-    idNormal = 1851876449
-    idSuperscript = 1936484469
-    idSubscript = 1936421479
-    idOTSuperscript = 1636787821
-    idOTSubscript = 1735485043
-End Enum
-
-
-''' <summary>
-''' Used as the type of Justification. The application reads only the Integer value, so member names
-''' can change but the numbers cannot.
-''' </summary>
-Public Enum idJustification
-    idLeftAlign = 1818521697
-    idCenterAlign = 1667331168
-    idRightAlign = 1919509857
-    idLeftJustified = 1818849633
-    idCenterJustified = 1668244320
-    idRightJustified = 1919116641
-    idFullyJustified = 1852404577
-End Enum
 
 ''' <summary>
 ''' Declared in this file, but no member of Text below takes or returns this type.
@@ -70,23 +14,24 @@ Public Enum idBasedOnType
     idCharacterSet = 1835822166
 End Enum
 
-Public Enum idCharacterAlignment
-    idGyoudoriFollowList = 1784897641
-    idGyoudoriAlignCenter = 1784895055
-End Enum
-
 Public Enum idSingleWordJustification
     idLeftAlignSingleWord = 1819570273
     idCenterAlignSingleWord = 1668437536
     idRightAlignSingleWord = 1919423329
     idFullJustifySingleWord = 1851862881
     idForcedJustify = 1801678449
+    idLeftAlign = 1818584692
+    idCenterAlign = 1667591796
+    idRightAlign = 1919379572
+    idFullyJustified = 1718971500
 End Enum
 
 Public Enum idKentenAlignment
     idKStraddle = 502
     idKLeft = 1818455919
     idKCenter = 1668334611
+    idAlignKentenLeft = 1248554604
+    idAlignKentenCenter = 1248554595
 End Enum
 
 Public Enum idKentenCharacterSet
@@ -102,110 +47,20 @@ Public Enum idKentenCharacterSet
     idKDotDash01 = 1818521200
     idKDotDash02 = 1818521201
     idKCustom = 1818521239
-End Enum
-
-''' <summary>
-''' Typed value of KentenKind. Unlisted values the application returns are kept as raw Integers
-''' rather than rejected.
-''' </summary>
-Public Enum idKentenCharacter
-    idKTriangle = 1818463084
-    idKSesame = 1819111276
-    idKDot = 1818521140
-    idKCircle = 1818520412
-    idKDoubleCircle = 1818520420
-    idKHalfCircle = 1818521196
-End Enum
-
-Public Enum idRubyKentenPosition
-    idBelowLeft = 1651058796
-    idAboveRight = 1650864244
+    idCharacterInput = 1248028777
+    idShiftJIS = 1249077875
+    idJIS = 1246382419
+    idKuten = 1248556404
+    idUnicode = 1249209961
 End Enum
 
 Public Enum idRubyTypes
     idGroup = 1650553716
     idMono = 1651066220
     idPOT = 1650553720
+    idGroupRuby = 1249011570
+    idPerCharacterRuby = 1249013859
 End Enum
-
-Public Enum idRubyAlignments
-    idCenter = 1632067188
-    idStartLine = 1632067174
-    idDistributeEvenly = 1632067171
-    idSingleDistributeEvenly = 1632067173
-    idDistributeWithNoSpace = 1632067175
-End Enum
-
-Public Enum idRubyOverhang
-    idRubyName = 1651850328
-    idRubyAnyRuby = 1651051898
-    idRubyNone = 1132202337
-End Enum
-
-Public Enum idGridAlignment
-    idOff = 1867889510
-    idOneCharacter = 1867888323
-    idTwoCharacters = 1867889471
-End Enum
-
-Public Enum idListType
-    idBulletList = 1836212068
-    idNumberedList = 1852665460
-End Enum
-
-Public Enum idOTFFigureStyle
-    idOTFTabular = 1332114292
-    idOTFProportional = 1332113264
-End Enum
-
-Public Enum idKinsokuType
-    idPushIn = 1784827502
-    idPushOut = 1886941806
-End Enum
-
-Public Enum idKinsokuHangTypes
-    idPlainText = 1886611316
-    idPlainTextKeepAll = 1886823023
-End Enum
-''' <summary>
-''' Used by the WarichuAlignment property, so these values must match what that property accepts.
-''' </summary>
-Public Enum idWarichuAlignment
-
-    '// Warichu Align Left
-    idWarichuAlignLeft = 1818521964
-    '// Warichu Align Right
-    idWarichuAlignRight = 1919117164
-    '// Warichu Align Center
-    idWarichuAlignCenter = 1668334258
-End Enum
-
-Public Enum idLeadingModel
-    idRoman = 1836409697
-    idIdeographicLeft = 1835365201
-    idIdeographicCenter = 1935830633
-    idIdeographicRight = 1768711777
-    idJis = 1852261217
-End Enum
-
-Public Enum idRuleWidth
-    idColumnWidth = 1667331958
-    idTextWidth = 1952542838
-End Enum
-
-''' <summary>
-''' Used by StartParagraph. Members are not ordered by value, so code must never compare them with
-''' &lt; or &gt; to mean earlier or later.
-''' </summary>
-Public Enum idStartParagraph
-    idAnywhere = 1650421614
-    idColumn = 1667326835
-    idFrame = 1717921094
-    idPage = 1885824106
-    idOddPage = 1868705138
-    idEvenPage = 761366131
-End Enum
-
 
 
     ''' <summary>

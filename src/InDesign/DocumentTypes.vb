@@ -122,6 +122,8 @@ Namespace InDesign
          idTabularOldstyle = 1330933620
         
          idDefault = 1147563124
+         idOTFTabular = 1332114292
+         idOTFProportional = 1332113264
     End Enum
     
     Public Enum idOpenTypeFeature
@@ -580,6 +582,11 @@ Namespace InDesign
          idRubyEqualAki = 1249011041
         
          idRuby1Aki = 1248997729
+         idCenter = 1632067188
+         idStartLine = 1632067174
+         idDistributeEvenly = 1632067171
+         idSingleDistributeEvenly = 1632067173
+         idDistributeWithNoSpace = 1632067175
     End Enum
     
     Public Enum idRubyKentenPosition
@@ -600,6 +607,9 @@ Namespace InDesign
          idRubyOverhangHalfChar = 1249011811
         
          idRubyOverhangNoLimit = 1249013621
+         idRubyName = 1651850328
+         idRubyAnyRuby = 1651051898
+         idRubyNone = 1132202337
     End Enum
     
     Public Enum idRubyParentSpacing
@@ -612,12 +622,6 @@ Namespace InDesign
          idRubyParentEqualAki = 1249014113
         
          idRubyParentFullJustify = 1249014634
-    End Enum
-    
-    Public Enum idRubyTypes
-         idGroupRuby = 1249011570
-        
-         idPerCharacterRuby = 1249013859
     End Enum
     
     Public Enum idRuleWidth
@@ -699,21 +703,6 @@ Namespace InDesign
          idNone = 1852796517
         
          idDrop = 2020623440
-    End Enum
-    
-    ''' <summary>
-    ''' idLeftAlign, idCenterAlign and idRightAlign have the same values here as in
-    ''' idTabStopAlignment and idWarichuAlignment. idCenterAlign also matches both vertical
-    ''' alignment enums. idFullyJustified matches idWarichuAlignment.
-    ''' </summary>
-    Public Enum idSingleWordJustification
-         idLeftAlign = 1818584692
-        
-         idCenterAlign = 1667591796
-        
-         idRightAlign = 1919379572
-        
-         idFullyJustified = 1718971500
     End Enum
     
     Public Enum idSoundPosterTypes
@@ -847,6 +836,11 @@ Namespace InDesign
          idNextOddPage = 1332765291
         
          idNextEvenPage = 1164993131
+         idColumn = 1667326835
+         idFrame = 1717921094
+         idPage = 1885824106
+         idOddPage = 1868705138
+         idEvenPage = 761366131
     End Enum
     
     Public Enum idStateTypes
@@ -1393,6 +1387,9 @@ Namespace InDesign
          idCenterJustified = 1667920756
         
          idRightJustified = 1919578996
+         idWarichuAlignLeft = 1818521964
+         idWarichuAlignRight = 1919117164
+         idWarichuAlignCenter = 1668334258
     End Enum
     
     Public Enum idXMLFileEncoding

@@ -19,6 +19,7 @@ Namespace InDesign
 		idAuto = 1635019116
 		idOverprintOn = 1701736302
 		idOverprintOff = 1701736294
+		idOverprint = 1784961155
 	End Enum
 
 	''' <summary>
@@ -49,6 +50,7 @@ Namespace InDesign
 		idNLCForm = 1247897454
 		idProportionalWidthForm = 1247897456
 		idFullWidthForm = 1247897446
+		idAllSolid = 1735746408
 	End Enum
 
 	Public Enum idAlternatingFillsTypes
@@ -244,6 +246,8 @@ Namespace InDesign
 		idSmallCaps = 1936548720
 		idAllCaps = 1634493296
 		idCapToSmallCap = 1664250723
+		idCapNormal = 1667328110
+		idAllSmallCaps = 1835756912
 	End Enum
 
 	Public Enum idChangecaseMode
@@ -260,6 +264,8 @@ Namespace InDesign
 		idAlignEmBottom = 1247896173
 		idAlignICFTop = 1248425072
 		idAlignICFBottom = 1248420461
+		idGyoudoriFollowList = 1784897641
+		idGyoudoriAlignCenter = 1784895055
 	End Enum
 
 	Public Enum idCharacterCountLocation
@@ -760,6 +766,9 @@ Namespace InDesign
 		idAlignEmBottom = 1247896173
 		idAlignICFTop = 1248425072
 		idAlignICFBottom = 1248420461
+		idOff = 1867889510
+		idOneCharacter = 1867888323
+		idTwoCharacters = 1867889471
 	End Enum
 
 	Public Enum idGridViewSettings
@@ -964,11 +973,6 @@ Namespace InDesign
 		idAwayFromBindingSide = 1633772147
 	End Enum
 
-	Public Enum idKentenAlignment
-		idAlignKentenLeft = 1248554604
-		idAlignKentenCenter = 1248554595
-	End Enum
-
 	Public Enum idKentenCharacter
 		idNone = 1852796517
 		idKentenSesameDot = 1248551795
@@ -982,20 +986,20 @@ Namespace InDesign
 		idKentenSmallBlackCircle = 1248555875
 		idKentenSmallWhiteCircle = 1248555895
 		idCustom = 1131639917
-	End Enum
-
-	Public Enum idKentenCharacterSet
-		idCharacterInput = 1248028777
-		idShiftJIS = 1249077875
-		idJIS = 1246382419
-		idKuten = 1248556404
-		idUnicode = 1249209961
+		idKTriangle = 1818463084
+		idKSesame = 1819111276
+		idKDot = 1818521140
+		idKCircle = 1818520412
+		idKDoubleCircle = 1818520420
+		idKHalfCircle = 1818521196
 	End Enum
 
 	Public Enum idKinsokuHangTypes
 		idNone = 1852796517
 		idKinsokuHangRegular = 1248553074
 		idKinsokuHangForce = 1248553062
+		idPlainText = 1886611316
+		idPlainTextKeepAll = 1886823023
 	End Enum
 
 	''' <summary>
@@ -1016,6 +1020,8 @@ Namespace InDesign
 		idKinsokuPushOutFirst = 1248554854
 		idKinsokuPushOutOnly = 1248554863
 		idKinsokuPrioritizeAdjustmentAmount = 1248553313
+		idPushIn = 1784827502
+		idPushOut = 1886941806
 	End Enum
 
 	''' <summary>
@@ -1031,6 +1037,11 @@ Namespace InDesign
 		idLeadingModelAkiAbove = 1248616801
 		idLeadingModelCenter = 1248619875
 		idLeadingModelCenterDown = 1248617316
+		idRoman = 1836409697
+		idIdeographicLeft = 1835365201
+		idIdeographicCenter = 1935830633
+		idIdeographicRight = 1768711777
+		idJis = 1852261217
 	End Enum
 
 	Public Enum idLineAlignment
