@@ -23,6 +23,7 @@ Partial Class DataViewForm
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         Me.dbpath = New System.Windows.Forms.TextBox
         Me.ExcelButton = New System.Windows.Forms.Button
+        Me.HyperLinkButton = New System.Windows.Forms.Button
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -44,7 +45,7 @@ Partial Class DataViewForm
         Me.dbpath.Location = New System.Drawing.Point(12, 12)
         Me.dbpath.Name = "dbpath"
         Me.dbpath.ReadOnly = True
-        Me.dbpath.Size = New System.Drawing.Size(496, 19)
+        Me.dbpath.Size = New System.Drawing.Size(376, 19)
         Me.dbpath.TabIndex = 0
         '
         'ExcelButton
@@ -57,6 +58,16 @@ Partial Class DataViewForm
         Me.ExcelButton.Text = "Excel出力"
         Me.ExcelButton.UseVisualStyleBackColor = True
         '
+        'HyperLinkButton
+        '
+        Me.HyperLinkButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.HyperLinkButton.Location = New System.Drawing.Point(398, 10)
+        Me.HyperLinkButton.Name = "HyperLinkButton"
+        Me.HyperLinkButton.Size = New System.Drawing.Size(110, 23)
+        Me.HyperLinkButton.TabIndex = 3
+        Me.HyperLinkButton.Text = "ハイパーリンク修正"
+        Me.HyperLinkButton.UseVisualStyleBackColor = True
+        '
         'DataViewForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -65,6 +76,7 @@ Partial Class DataViewForm
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.dbpath)
         Me.Controls.Add(Me.ExcelButton)
+        Me.Controls.Add(Me.HyperLinkButton)
         Me.Name = "DataViewForm"
         Me.Text = "DataViewForm"
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -75,6 +87,7 @@ Partial Class DataViewForm
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents dbpath As System.Windows.Forms.TextBox
     Friend WithEvents ExcelButton As System.Windows.Forms.Button
+    Friend WithEvents HyperLinkButton As System.Windows.Forms.Button
 
 End Class
 End Namespace
