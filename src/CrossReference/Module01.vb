@@ -31,8 +31,8 @@ Module Module01
 
 
         ' DateString gives one database file per day; Create_mdb deletes a same-day file before
-        ' rebuilding it.
-        Dim dbpath = System.IO.Path.GetTempPath & "\_hldb" & DateString
+        ' rebuilding it. The name ends in ".mdb", as DeleteMDB deletes it.
+        Dim dbpath = System.IO.Path.GetTempPath & "\_hldb" & DateString & ".mdb"
 
         DataViewForm.dbpath.Text = dbpath
 
@@ -154,7 +154,9 @@ Module Module01
         Next
 
         DBconnection.Close()
-        DG.Columns(5).Width = 0
+        ' As narrow as allowed: .NET Framework takes a width below MinimumWidth as MinimumWidth, where
+        ' Mono throws.
+        DG.Columns(5).Width = DG.Columns(5).MinimumWidth
         For icnt = 0 To 4
             DG.AutoResizeColumn(icnt)
         Next icnt
