@@ -11,6 +11,7 @@ Namespace InDesign
 ''' </summary>
 <ComImport(), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("7761757A-D3DE-11D1-AAA6-00C04FA349C7")>
 Public Interface Rectangle
+    Inherits SplineItem, GraphicContainers
 
     ''' <summary>
     ''' Every DispId in this interface must match the application's type library exactly. A wrong

@@ -33,6 +33,12 @@ End Interface
 Public Interface FormFields
 End Interface
 
+Public Interface Formatable
+End Interface
+
+Public Interface GraphicContainers
+End Interface
+
 Public Interface GraphicLines
 End Interface
 
@@ -102,6 +108,9 @@ End Interface
 Public Interface Polygons
 End Interface
 
+Public Interface Positionables
+End Interface
+
 Public Interface Rectangles
 End Interface
 
@@ -150,10 +159,16 @@ End Interface
 Public Interface Texts
 End Interface
 
+Public Interface Transformable
+End Interface
+
 Public Interface WMFs
 End Interface
 
 Public Interface Words
+End Interface
+
+Public Interface XMLContent
 End Interface
 
 Public Interface XMLElement

@@ -10,6 +10,7 @@ Namespace InDesign
 <Guid("D7D2C130-D321-11D1-AAA2-00C04FA349C7"), ComImport(), _
     InterfaceType(ComInterfaceType.InterfaceIsIDispatch)> _
 Public Interface PageItem
+    Inherits Formatable, XMLContent, Transformable, Positionables
 
 #Region " Methods "
     ''' <summary>
@@ -504,6 +505,12 @@ Public Interface PageItem
 
     <DispId(1735553139)> _
     ReadOnly Property Groups() As <MarshalAs(UnmanagedType.Interface)> InDesign.Groups
+
+    <DispId(1181115507)> _
+    ReadOnly Property FormFields() As <MarshalAs(UnmanagedType.Interface)> InDesign.FormFields
+
+    <DispId(1349740659)> _
+    ReadOnly Property Buttons() As <MarshalAs(UnmanagedType.Interface)> InDesign.Buttons
 #End Region  ' Properties
 
 End Interface
