@@ -36,7 +36,16 @@ End Interface
 Public Interface Formatable
 End Interface
 
+Public Interface GotoPreviousViewBehavior
+End Interface
+
+Public Interface GradientStops
+End Interface
+
 Public Interface GraphicContainers
+End Interface
+
+Public Interface GraphicLayerOption
 End Interface
 
 Public Interface GraphicLines
@@ -90,6 +99,9 @@ End Interface
 Public Interface Ovals
 End Interface
 
+Public Interface PDFExportPreset
+End Interface
+
 Public Interface PICTs
 End Interface
 
@@ -111,10 +123,19 @@ End Interface
 Public Interface Positionables
 End Interface
 
+Public Interface PrinterPreset
+End Interface
+
+Public Interface RadiobuttonGroup
+End Interface
+
 Public Interface Rectangles
 End Interface
 
 Public Interface Rows
+End Interface
+
+Public Interface Section
 End Interface
 
 Public Interface Sounds
