@@ -60,6 +60,9 @@ End Interface
 Public Interface Groups
 End Interface
 
+Public Interface ImageIOPreference
+End Interface
+
 Public Interface Images
 End Interface
 
