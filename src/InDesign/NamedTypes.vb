@@ -9,6 +9,9 @@ End Interface
 Public Interface BaselineFrameGridOption
 End Interface
 
+Public Interface Behaviors
+End Interface
+
 Public Interface Bullet
 End Interface
 
@@ -34,6 +37,24 @@ Public Interface FormFields
 End Interface
 
 Public Interface Formatable
+End Interface
+
+Public Interface GotoAnchorBehaviors
+End Interface
+
+Public Interface GotoFirstPageBehaviors
+End Interface
+
+Public Interface GotoLastPageBehaviors
+End Interface
+
+Public Interface GotoNextPageBehaviors
+End Interface
+
+Public Interface GotoNextViewBehaviors
+End Interface
+
+Public Interface GotoPreviousPageBehaviors
 End Interface
 
 Public Interface GotoPreviousViewBehavior
@@ -81,6 +102,9 @@ End Interface
 Public Interface Link
 End Interface
 
+Public Interface MovieBehaviors
+End Interface
+
 Public Interface Movies
 End Interface
 
@@ -97,6 +121,9 @@ Public Interface Notes
 End Interface
 
 Public Interface Objects
+End Interface
+
+Public Interface OpenFileBehaviors
 End Interface
 
 Public Interface Ovals
@@ -141,7 +168,13 @@ End Interface
 Public Interface Section
 End Interface
 
+Public Interface SoundBehaviors
+End Interface
+
 Public Interface Sounds
+End Interface
+
+Public Interface States
 End Interface
 
 Public Interface StoryPreference
@@ -184,6 +217,9 @@ Public Interface Texts
 End Interface
 
 Public Interface Transformable
+End Interface
+
+Public Interface ViewZoomBehaviors
 End Interface
 
 Public Interface WMFs
