@@ -6,6 +6,12 @@ Namespace InDesign
 Public Interface Asset
 End Interface
 
+Public Interface AutoCorrectPreference
+End Interface
+
+Public Interface AutoCorrectTables
+End Interface
+
 Public Interface BaselineFrameGridOption
 End Interface
 
@@ -15,19 +21,82 @@ End Interface
 Public Interface Bullet
 End Interface
 
+Public Interface ButtonPreference
+End Interface
+
 Public Interface Buttons
 End Interface
 
 Public Interface Cells
 End Interface
 
+Public Interface CharacterStyles
+End Interface
+
 Public Interface Characters
+End Interface
+
+Public Interface CjkGridPreference
+End Interface
+
+Public Interface Color
+End Interface
+
+Public Interface ColorSetting
+End Interface
+
+Public Interface Colors
 End Interface
 
 Public Interface Columns
 End Interface
 
+Public Interface CompositeFonts
+End Interface
+
+Public Interface DashedStrokeStyles
+End Interface
+
+Public Interface DataMergeOption
+End Interface
+
+Public Interface Dialogs
+End Interface
+
+Public Interface DictionaryPreference
+End Interface
+
+Public Interface DisplayPerformancePreference
+End Interface
+
+Public Interface DisplaySettings
+End Interface
+
+Public Interface DocumentPreference
+End Interface
+
+Public Interface DottedStrokeStyles
+End Interface
+
+Public Interface EPSExportPreference
+End Interface
+
+Public Interface EPSImportPreference
+End Interface
+
 Public Interface EPSs
+End Interface
+
+Public Interface ExcelImportPreference
+End Interface
+
+Public Interface FlattenerPresets
+End Interface
+
+Public Interface Fonts
+End Interface
+
+Public Interface FootnoteOption
 End Interface
 
 Public Interface Footnotes
@@ -37,6 +106,12 @@ Public Interface FormFields
 End Interface
 
 Public Interface Formatable
+End Interface
+
+Public Interface GalleyPreference
+End Interface
+
+Public Interface GeneralPreference
 End Interface
 
 Public Interface GotoAnchorBehaviors
@@ -63,6 +138,9 @@ End Interface
 Public Interface GradientStops
 End Interface
 
+Public Interface Gradients
+End Interface
+
 Public Interface GraphicContainers
 End Interface
 
@@ -78,7 +156,19 @@ End Interface
 Public Interface GridDataInformation
 End Interface
 
+Public Interface GridPreference
+End Interface
+
+Public Interface GridPrintingPreference
+End Interface
+
 Public Interface Groups
+End Interface
+
+Public Interface GuidePreference
+End Interface
+
+Public Interface IMEPreference
 End Interface
 
 Public Interface ImageIOPreference
@@ -87,10 +177,40 @@ End Interface
 Public Interface Images
 End Interface
 
+Public Interface InBookletPreferencesObject
+End Interface
+
+Public Interface IndexOptions
+End Interface
+
+Public Interface Inks
+End Interface
+
 Public Interface InsertionPoints
 End Interface
 
+Public Interface JPEGExportPreference
+End Interface
+
+Public Interface KinsokuTables
+End Interface
+
+Public Interface LanguagesWithVendors
+End Interface
+
 Public Interface Layer
+End Interface
+
+Public Interface LayoutAdjustmentPreference
+End Interface
+
+Public Interface LayoutGridDataInformation
+End Interface
+
+Public Interface LayoutWindows
+End Interface
+
+Public Interface Libraries
 End Interface
 
 Public Interface Library
@@ -102,6 +222,18 @@ End Interface
 Public Interface Link
 End Interface
 
+Public Interface MarginPreference
+End Interface
+
+Public Interface MixedInkGroups
+End Interface
+
+Public Interface MixedInks
+End Interface
+
+Public Interface MojikumiTables
+End Interface
+
 Public Interface MovieBehaviors
 End Interface
 
@@ -109,6 +241,9 @@ Public Interface Movies
 End Interface
 
 Public Interface NamedGrid
+End Interface
+
+Public Interface NamedGrids
 End Interface
 
 Public Interface NestedStyles
@@ -120,6 +255,9 @@ End Interface
 Public Interface Notes
 End Interface
 
+Public Interface ObjectStyles
+End Interface
+
 Public Interface Objects
 End Interface
 
@@ -127,6 +265,9 @@ Public Interface OpenFileBehaviors
 End Interface
 
 Public Interface Ovals
+End Interface
+
+Public Interface PDFExportPreference
 End Interface
 
 Public Interface PDFExportPreset
@@ -141,10 +282,19 @@ End Interface
 Public Interface PageItems
 End Interface
 
+Public Interface ParagraphStyles
+End Interface
+
 Public Interface Paragraphs
 End Interface
 
+Public Interface PasteboardPreference
+End Interface
+
 Public Interface Paths
+End Interface
+
+Public Interface PolygonPreference
 End Interface
 
 Public Interface Polygons
@@ -165,6 +315,15 @@ End Interface
 Public Interface Rows
 End Interface
 
+Public Interface SVGExportPreference
+End Interface
+
+Public Interface ScriptArg
+End Interface
+
+Public Interface ScriptPreference
+End Interface
+
 Public Interface Section
 End Interface
 
@@ -174,7 +333,13 @@ End Interface
 Public Interface Sounds
 End Interface
 
+Public Interface SpellPreference
+End Interface
+
 Public Interface States
+End Interface
+
+Public Interface StoryGridDataInformation
 End Interface
 
 Public Interface StoryPreference
@@ -183,10 +348,22 @@ End Interface
 Public Interface StoryWindow
 End Interface
 
+Public Interface StoryWindows
+End Interface
+
+Public Interface StripedStrokeStyles
+End Interface
+
 Public Interface StrokeStyle
 End Interface
 
+Public Interface StrokeStyles
+End Interface
+
 Public Interface Swatch
+End Interface
+
+Public Interface Swatches
 End Interface
 
 Public Interface TabStops
@@ -195,7 +372,19 @@ End Interface
 Public Interface Tables
 End Interface
 
+Public Interface TaggedTextExportPreference
+End Interface
+
+Public Interface TaggedTextImportPreference
+End Interface
+
 Public Interface TextColumns
+End Interface
+
+Public Interface TextEditingPreference
+End Interface
+
+Public Interface TextExportPreference
 End Interface
 
 Public Interface TextFramePreference
@@ -204,7 +393,13 @@ End Interface
 Public Interface TextFrames
 End Interface
 
+Public Interface TextImportPreference
+End Interface
+
 Public Interface TextPaths
+End Interface
+
+Public Interface TextPreference
 End Interface
 
 Public Interface TextStyleRanges
@@ -216,13 +411,37 @@ End Interface
 Public Interface Texts
 End Interface
 
+Public Interface Tints
+End Interface
+
+Public Interface TransformPreference
+End Interface
+
 Public Interface Transformable
+End Interface
+
+Public Interface TransparencyPreference
+End Interface
+
+Public Interface TrapPresets
+End Interface
+
+Public Interface UserDictionaries
+End Interface
+
+Public Interface ViewPreference
 End Interface
 
 Public Interface ViewZoomBehaviors
 End Interface
 
 Public Interface WMFs
+End Interface
+
+Public Interface Windows
+End Interface
+
+Public Interface WordRTFImportPreference
 End Interface
 
 Public Interface Words
@@ -234,7 +453,28 @@ End Interface
 Public Interface XMLElement
 End Interface
 
+Public Interface XMLExportMaps
+End Interface
+
+Public Interface XMLExportPreference
+End Interface
+
+Public Interface XMLImportMaps
+End Interface
+
+Public Interface XMLImportPreference
+End Interface
+
 Public Interface XMLItem
+End Interface
+
+Public Interface XMLPreference
+End Interface
+
+Public Interface XMLTags
+End Interface
+
+Public Interface XMLViewPreference
 End Interface
 
 End Namespace
