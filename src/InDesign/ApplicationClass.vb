@@ -211,7 +211,7 @@ Namespace InDesign
         <DispId(1868853091), MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall)> _
         Public Overridable Function Open(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal From As Object, _
                             <[In]()> Optional ByVal ShowingWindow As Boolean = True) _
-                            As <MarshalAs(UnmanagedType.Struct)> Object Implements _Application.Open
+                            As <MarshalAs(UnmanagedType.Struct)> Object Implements _Application.Open, Application.Open
         End Function
 
         ''' <summary>
@@ -1105,7 +1105,7 @@ Namespace InDesign
         End Property
 
         <DispId(1685021555)> _
-        Public Overridable ReadOnly Property Documents() As <MarshalAs(UnmanagedType.Interface)> Documents Implements _Application.Documents
+        Public Overridable ReadOnly Property Documents() As <MarshalAs(UnmanagedType.Interface)> Documents Implements _Application.Documents, Application.Documents
             <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1685021555)> _
             Get
             End Get
@@ -1189,7 +1189,7 @@ Namespace InDesign
         End Property
 
         <DispId(1114598259)> _
-        Public Overridable ReadOnly Property Books() As <MarshalAs(UnmanagedType.Interface)> Books Implements _Application.Books
+        Public Overridable ReadOnly Property Books() As <MarshalAs(UnmanagedType.Interface)> Books Implements _Application.Books, Application.Books
             <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1114598259)> _
             Get
             End Get
