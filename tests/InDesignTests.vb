@@ -1,0 +1,109 @@
+''' <summary>
+''' 相互参照 and the page and book checks it relies on, over a book of two documents that each test
+''' writes into its own temp folder for the InDesign stand-in (INDESIGN_BOOKS).
+''' </summary>
+<Collection("InDesign")>
+Public Class InDesignTests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        File.WriteAllLines(Path.Combine(Folder, "Book.indb"), {"A.indd", "B.indd"})
+        Dim A = <Document>
+                    <HyperlinkURLDestination Name="http://example.com/"/>
+                    <Hyperlink Name="Link1" DestinationDocument="B.indd" Destination="Fig1">
+                        <HyperlinkTextSource>5ページ参照</HyperlinkTextSource>
+                    </Hyperlink>
+                    <Hyperlink Name="Link2" DestinationDocument="B.indd" Destination="Table1">
+                        <HyperlinkTextSource>see Page 9</HyperlinkTextSource>
+                    </Hyperlink>
+                    <Hyperlink Name="Link3" DestinationDocument="B.indd" Destination="Fig1">
+                        <HyperlinkTextSource>図1 P.7</HyperlinkTextSource>
+                    </Hyperlink>
+                    <Hyperlink Name="Web" DestinationDocument="A.indd" Destination="http://example.com/">
+                        <HyperlinkTextSource>Webサイト</HyperlinkTextSource>
+                    </Hyperlink>
+                </Document>
+        Dim B = <Document>
+                    <Page Name="3">
+                        <TextFrame><HyperlinkTextDestination Name="Table1">表1</HyperlinkTextDestination></TextFrame>
+                    </Page>
+                    <Page Name="12">
+                        <TextFrame><HyperlinkTextDestination Name="Fig1">図1</HyperlinkTextDestination></TextFrame>
+                    </Page>
+                </Document>
+        A.Save(Path.Combine(Folder, "A.indd"))
+        B.Save(Path.Combine(Folder, "B.indd"))
+        File.WriteAllText(Path.Combine(Folder, "Other.indd"), "<Document />")
+        Environment.SetEnvironmentVariable("INDESIGN_BOOKS", Path.Combine(Folder, "Book.indb"))
+        InDesignStandIn.Application.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub Update_CrossReference_RewritesEachPageReferenceToItsDestinationsPageAndSaves()
+        Dim Caption As String = Nothing
+        ' The closing message is modal: close it as a user would once it shows.
+        Dim CloseMessage As New Timer With {.Interval = 100}
+        AddHandler CloseMessage.Tick, Sub()
+                                          For Each Shown As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                              If Shown.Modal Then
+                                                  Caption = Shown.Text
+                                                  Shown.Close()
+                                              End If
+                                          Next
+                                      End Sub
+        CloseMessage.Start()
+        Update_CrossReference()
+        CloseMessage.Stop()
+
+        Assert.Equal("処理終了", Caption)
+        Dim Grid = CType(Application.OpenForms("DataViewForm").Controls("DataGridView1"), DataGridView)
+        Dim Rows = Grid.Rows.Cast(Of DataGridViewRow).Select(Function(Row) String.Join("|", Row.Cells.Cast(Of DataGridViewCell).Select(Function(Cell) Convert.ToString(Cell.Value))))
+        Assert.Equal({"1|A|Link1|5ページ参照|12ページ参照",
+                      "2|A|Link2|see Page 9|see page 3",
+                      "3|A|Link3|図1 P.7|図1 P.12",
+                      "4|A|Web|Webサイト|"}, Rows)
+
+        Dim Links = XDocument.Load(Path.Combine(Folder, "A.indd")).Root.Elements("Hyperlink").Select(Function(Link) String.Join("|", Link.Elements().Select(Function(El) If(El.@Key, "") & El.Value)))
+        Assert.Equal({"12ページ参照|DestDocB|DestNameFig1",
+                      "see page 3|DestDocB|DestNameTable1",
+                      "図1 P.12|DestDocB|DestNameFig1",
+                      "Webサイト"}, Links)
+        Assert.Empty(New InDesignStandIn.Application().Documents)
+    End Sub
+
+    <Fact>
+    Public Sub GetPageNoAndGetDocument_FindThePageAndDocumentOfAFrame_OrFalseAndNothing()
+        Dim InddApp As InDesign.Application = CreateObject("InDesign.Application.CS2_J")
+        Dim B As InDesign.Document = InddApp.Open(Path.Combine(Folder, "B.indd"))
+        Dim Fig1 As Object = B.HyperlinkTextDestinations.Item(2)
+        Assert.Equal("12", GetPageNo(Fig1.DestinationText.ParentTextFrames(1)))
+        Assert.Same(B, GetDocument(Fig1.DestinationText.ParentTextFrames(1)))
+
+        Dim Loose = DispatchProxy.Wrap(Of InDesign.TextFrame)(New LooseFrame With {.Parent = InddApp})
+        Assert.Equal("False", GetPageNo(Loose))
+        Assert.Null(GetDocument(Loose))
+    End Sub
+
+    ''' <summary>
+    ''' A text frame whose parent chain holds no page and no document.
+    ''' </summary>
+    Public Class LooseFrame
+        Public Property Parent As Object
+    End Class
+
+    <Fact>
+    Public Sub CheckDocInBook_ComparesPathsWithoutRegardToCase()
+        Dim InddApp As InDesign.Application = CreateObject("InDesign.Application.CS2_J")
+        Dim Book = InddApp.Books.Cast(Of InDesign.Book).Single()
+        Assert.True(CheckDocInBook(InddApp.Open(Path.Combine(Folder, "b.INDD")), Book))
+        Assert.False(CheckDocInBook(InddApp.Open(Path.Combine(Folder, "Other.indd")), Book))
+    End Sub
+
+End Class
