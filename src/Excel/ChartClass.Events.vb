@@ -1,7 +1,8 @@
 Namespace Excel
 
-' The chart events of ChartEvents_Event that ChartClass implements. Those whose name ChartClass already
-' gives a method carry the interface's name in front, as WorkbookClass does for Activate.
+' The events of ChartEvents_Event, which ChartClass implements. An event whose name ChartClass already
+' gives to a method (Activate, Select) carries the interface's name in front, as WorkbookClass's
+' Activate event does.
 Partial Public Class ChartClass
     Public Event ChartEvents_Event_Activate As ChartEvents_ActivateEventHandler Implements ChartEvents_Event.Activate
     Public Event Deactivate As ChartEvents_DeactivateEventHandler Implements ChartEvents_Event.Deactivate

@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Namespace Excel
 
 ' The events interfaces: the events that WorkbookClass, OLEObjectClass and ChartEvents_EventProvider
