@@ -25,7 +25,7 @@ Public Class ExcelExportTests
     End Sub
 
     ' Module01 works on the program's default instance of the form (My.Forms.DataViewForm).
-    Private Shared Function DefaultDataViewForm() As Form
+    Friend Shared Function DefaultDataViewForm() As Form
         Dim Forms = GetType(DataViewForm).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
         Return CType(Forms.GetType().GetProperty("DataViewForm").GetValue(Forms, Nothing), Form)
     End Function

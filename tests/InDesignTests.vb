@@ -1,8 +1,11 @@
+' Test classes run one at a time: under Mono, windows driven from two threads at once crash the test
+' host (fontconfig), and INDESIGN_BOOKS belongs to the whole process.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' 相互参照 and the page and book checks it relies on, over a book of two documents that each test
 ''' writes into its own temp folder for the InDesign stand-in (INDESIGN_BOOKS).
 ''' </summary>
-<Collection("InDesign")>
 Public Class InDesignTests
     Implements IDisposable
 
@@ -63,7 +66,7 @@ Public Class InDesignTests
         CloseMessage.Stop()
 
         Assert.Equal("処理終了", Caption)
-        Dim Grid = CType(Application.OpenForms("DataViewForm").Controls("DataGridView1"), DataGridView)
+        Dim Grid = CType(ExcelExportTests.DefaultDataViewForm().Controls("DataGridView1"), DataGridView)
         Dim Rows = Grid.Rows.Cast(Of DataGridViewRow).Select(Function(Row) String.Join("|", Row.Cells.Cast(Of DataGridViewCell).Select(Function(Cell) Convert.ToString(Cell.Value))))
         Assert.Equal({"1|A|Link1|5ページ参照|12ページ参照",
                       "2|A|Link2|see Page 9|see page 3",
