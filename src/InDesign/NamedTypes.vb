@@ -1,8 +1,8 @@
 Namespace InDesign
 
-' Types that the interop declarations of this folder only name, as parameter, property or return
-' types, and that no file of the folder declares: plain empty interfaces, as PageItem.vb declares its
-' type.
+' Types that the interop declarations of this folder only name, as base, parameter, property or
+' return types, and that no file of the folder declares: plain empty interfaces, as PageItem.vb
+' declares its type.
 Public Interface Asset
 End Interface
 
