@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 Public Class ExcelExportTests
@@ -23,11 +22,5 @@ Public Class ExcelExportTests
                       "2" & vbTab & "第2章" & vbTab & "表3" & vbTab & "P.8" & vbTab & "P.14"}, File.ReadAllLines(LogPath))
         File.Delete(LogPath)
     End Sub
-
-    ' Module01 works on the program's default instance of the form (My.Forms.DataViewForm).
-    Friend Shared Function DefaultDataViewForm() As Form
-        Dim Forms = GetType(DataViewForm).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-        Return CType(Forms.GetType().GetProperty("DataViewForm").GetValue(Forms, Nothing), Form)
-    End Function
 
 End Class

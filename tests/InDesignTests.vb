@@ -9,11 +9,9 @@
 Public Class InDesignTests
     Implements IDisposable
 
-    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly BookFiles As TestBook
 
     Public Sub New()
-        Directory.CreateDirectory(Folder)
-        File.WriteAllLines(Path.Combine(Folder, "Book.indb"), {"A.indd", "B.indd"})
         Dim A = <Document>
                     <HyperlinkURLDestination Name="http://example.com/"/>
                     <Hyperlink Name="Link1" DestinationDocument="B.indd" Destination="Fig1">
@@ -37,43 +35,23 @@ Public Class InDesignTests
                         <TextFrame><HyperlinkTextDestination Name="Fig1">図1</HyperlinkTextDestination></TextFrame>
                     </Page>
                 </Document>
-        A.Save(Path.Combine(Folder, "A.indd"))
-        B.Save(Path.Combine(Folder, "B.indd"))
-        File.WriteAllText(Path.Combine(Folder, "Other.indd"), "<Document />")
-        Environment.SetEnvironmentVariable("INDESIGN_BOOKS", Path.Combine(Folder, "Book.indb"))
-        InDesignStandIn.Application.Reset()
+        BookFiles = New TestBook(("A.indd", A), ("B.indd", B))
+        File.WriteAllText(BookFiles.PathOf("Other.indd"), "<Document />")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.Delete(Folder, True)
+        BookFiles.Dispose()
     End Sub
 
     <Fact>
     Public Sub Update_CrossReference_RewritesEachPageReferenceToItsDestinationsPageAndSaves()
-        Dim Caption As String = Nothing
-        ' The closing message is modal: close it as a user would once it shows.
-        Dim CloseMessage As New Timer With {.Interval = 100}
-        AddHandler CloseMessage.Tick, Sub()
-                                          For Each Shown As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                              If Shown.Modal Then
-                                                  Caption = Shown.Text
-                                                  Shown.Close()
-                                              End If
-                                          Next
-                                      End Sub
-        CloseMessage.Start()
-        Update_CrossReference()
-        CloseMessage.Stop()
-
-        Assert.Equal("処理終了", Caption)
-        Dim Grid = CType(ExcelExportTests.DefaultDataViewForm().Controls("DataGridView1"), DataGridView)
-        Dim Rows = Grid.Rows.Cast(Of DataGridViewRow).Select(Function(Row) String.Join("|", Row.Cells.Cast(Of DataGridViewCell).Select(Function(Cell) Convert.ToString(Cell.Value))))
+        Assert.Equal("処理終了", CaptionOfClosingMessage(AddressOf Update_CrossReference))
         Assert.Equal({"1|A|Link1|5ページ参照|12ページ参照",
                       "2|A|Link2|see Page 9|see page 3",
                       "3|A|Link3|図1 P.7|図1 P.12",
-                      "4|A|Web|Webサイト|"}, Rows)
+                      "4|A|Web|Webサイト|"}, RowsOf(DefaultDataViewForm().DataGridView1))
 
-        Dim Links = XDocument.Load(Path.Combine(Folder, "A.indd")).Root.Elements("Hyperlink").Select(Function(Link) String.Join("|", Link.Elements().Select(Function(El) If(El.@Key, "") & El.Value)))
+        Dim Links = XDocument.Load(BookFiles.PathOf("A.indd")).Root.Elements("Hyperlink").Select(Function(Link) String.Join("|", Link.Elements().Select(Function(El) If(El.@Key, "") & El.Value)))
         Assert.Equal({"12ページ参照|DestDocB|DestNameFig1",
                       "see page 3|DestDocB|DestNameTable1",
                       "図1 P.12|DestDocB|DestNameFig1",
@@ -84,7 +62,7 @@ Public Class InDesignTests
     <Fact>
     Public Sub GetPageNoAndGetDocument_FindThePageAndDocumentOfAFrame_OrFalseAndNothing()
         Dim InddApp As InDesign.Application = CreateObject("InDesign.Application.CS2_J")
-        Dim B As InDesign.Document = InddApp.Open(Path.Combine(Folder, "B.indd"))
+        Dim B As InDesign.Document = InddApp.Open(BookFiles.PathOf("B.indd"))
         Dim Fig1 As Object = B.HyperlinkTextDestinations.Item(2)
         Assert.Equal("12", GetPageNo(Fig1.DestinationText.ParentTextFrames(1)))
         Assert.Same(B, GetDocument(Fig1.DestinationText.ParentTextFrames(1)))
@@ -105,8 +83,8 @@ Public Class InDesignTests
     Public Sub CheckDocInBook_ComparesPathsWithoutRegardToCase()
         Dim InddApp As InDesign.Application = CreateObject("InDesign.Application.CS2_J")
         Dim Book = InddApp.Books.Cast(Of InDesign.Book).Single()
-        Assert.True(CheckDocInBook(InddApp.Open(Path.Combine(Folder, "b.INDD")), Book))
-        Assert.False(CheckDocInBook(InddApp.Open(Path.Combine(Folder, "Other.indd")), Book))
+        Assert.True(CheckDocInBook(InddApp.Open(BookFiles.PathOf("b.INDD")), Book))
+        Assert.False(CheckDocInBook(InddApp.Open(BookFiles.PathOf("Other.indd")), Book))
     End Sub
 
 End Class

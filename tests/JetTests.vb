@@ -1,14 +1,14 @@
+Imports System.Data.OleDb
+
 Public Class JetTests
     Implements IDisposable
 
     ' A database file named as Set_HyperLinks names the day's one, and a connection to it made as
-    ' Set_HyperLinks makes it. The connection and commands are the program's own System.Data.OleDb
-    ' classes (stubs/Jet); System.Data's namesakes make those names ambiguous here, so they are made
-    ' from the program's assembly.
+    ' Set_HyperLinks makes it, through the program's own System.Data.OleDb classes (stubs/Jet).
     Private ReadOnly DbPath As String = Path.GetTempPath & "\_hldbtest" & Guid.NewGuid().ToString("N") & ".mdb"
-    Private ReadOnly Connection As Object = GetType(Module01).Assembly.CreateInstance("System.Data.OleDb.OleDbConnection")
-    Private ReadOnly Cmd As Object = GetType(Module01).Assembly.CreateInstance("System.Data.OleDb.OleDbCommand")
-    Private ReadOnly Cmd2 As Object = GetType(Module01).Assembly.CreateInstance("System.Data.OleDb.OleDbCommand")
+    Private ReadOnly Connection As New OleDbConnection
+    Private ReadOnly Cmd As New OleDbCommand
+    Private ReadOnly Cmd2 As New OleDbCommand
 
     Public Sub New()
         Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + DbPath
