@@ -1,7 +1,7 @@
 Namespace Excel
 
-' The member of Worksheet beyond _Worksheet (the one CrossReference.Module01 calls), which ChartClass's
-' neighbour WorksheetClass must implement as it implements Worksheet.
+' Range, the member of Worksheet beyond _Worksheet (CrossReference.Module01 calls it), which
+' WorksheetClass must implement as it implements Worksheet.
 Partial Public Class WorksheetClass
     Public Overridable ReadOnly Property Range(ByVal Address As Object) As Range Implements Worksheet.Range
         Get
