@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 Public Class ExcelExportTests
 
     <Theory>
@@ -9,7 +7,7 @@ Public Class ExcelExportTests
         Dim LogPath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop, Environment.SpecialFolderOption.Create), FileName)
         File.Delete(LogPath)
         Dim Form = DefaultDataViewForm()
-        Dim Grid = CType(Form.Controls("DataGridView1"), DataGridView)
+        Dim Grid = Form.DataGridView1
         DataGridView_Header_Set(Grid, 0)
         Grid.Rows.Add("7", "第1章", "図1", "5ページ参照", "12ページ参照")
         Grid.Rows.Add("9", "第2章", "表3", "P.8", "P.14")

@@ -28,8 +28,9 @@ Public Class DataViewForm
             If Row.Cells(5).Value = "-1" And Trim(Row.Cells(3).Value) <> "" And Trim(Row.Cells(4).Value) <> "" Then
                 Result = Update_HyperLinkSet(Row.Cells(1).Value, Row.Cells(2).Value, Row.Cells(3).Value, Row.Cells(4).Value, DBcommand)
                 If Result <> "" Then
-                    Row.Cells(3).Value = Split(Result, "$?$")(0)
-                    Row.Cells(4).Value = Split(Result, "$?$")(1)
+                    Dim Destination = Split(Result, "$?$")
+                    Row.Cells(3).Value = Destination(0)
+                    Row.Cells(4).Value = Destination(1)
                     Row.Cells(5).Value = ""
                 End If
             End If
