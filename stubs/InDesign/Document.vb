@@ -135,7 +135,7 @@ Public Class Hyperlink
     End Property
 
     Public Sub InsertLabel(ByVal Key As String, ByVal Value As String) Implements InDesign.Hyperlink.InsertLabel
-        Dim Label = El.Elements("Label").FirstOrDefault(Function(L) L.@Key = Key)
+        Dim Label = LabelOf(Key)
         If Label Is Nothing Then
             Label = New XElement("Label", New XAttribute("Key", Key))
             El.Add(Label)
@@ -144,8 +144,15 @@ Public Class Hyperlink
     End Sub
 
     Public Function ExtractLabel(ByVal Key As String) As String Implements InDesign.Hyperlink.ExtractLabel
-        Dim Label = El.Elements("Label").FirstOrDefault(Function(L) L.@Key = Key)
+        Dim Label = LabelOf(Key)
         Return If(Label Is Nothing, "", Label.Value)
+    End Function
+
+    ''' <summary>
+    ''' The link's label of that key, or Nothing.
+    ''' </summary>
+    Private Function LabelOf(ByVal Key As String) As XElement
+        Return El.Elements("Label").FirstOrDefault(Function(L) L.@Key = Key)
     End Function
 End Class
 
