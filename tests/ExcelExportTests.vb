@@ -4,7 +4,7 @@ Public Class ExcelExportTests
     <InlineData("相互参照", "相互参照_Log.xls")>
     <InlineData("ハイパーリンク修正結果", "HyperLink_Log.xls")>
     Public Sub ExportExcelFile_WritesTheGridToTheLogOnTheDesktop(ByVal Title As String, ByVal FileName As String)
-        Dim LogPath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop, Environment.SpecialFolderOption.Create), FileName)
+        Dim LogPath = DesktopLog(FileName)
         File.Delete(LogPath)
         Dim Form = DefaultDataViewForm()
         Dim Grid = Form.DataGridView1

@@ -20,19 +20,21 @@ Public Class JetTests
         File.Delete(DbPath)
     End Sub
 
-    Private Function Execute(ByVal Sql As String, ByVal ParamArray Values() As Object) As Boolean
+    ' Cmd's parameters: the values, in order.
+    Private Sub Bind(ByVal Values() As Object)
         Cmd.Parameters.Clear()
         For Each Value In Values
             Cmd.Parameters.AddWithValue("?", Value)
         Next
+    End Sub
+
+    Private Function Execute(ByVal Sql As String, ByVal ParamArray Values() As Object) As Boolean
+        Bind(Values)
         Return OleSQLCmd(Cmd, Sql)
     End Function
 
     Private Function SelectInt(ByVal Sql As String, ByVal ParamArray Values() As Object) As Integer
-        Cmd.Parameters.Clear()
-        For Each Value In Values
-            Cmd.Parameters.AddWithValue("?", Value)
-        Next
+        Bind(Values)
         Return OleCmdSelectInt(Cmd, Sql)
     End Function
 

@@ -87,7 +87,7 @@ Public Class LinkRestoreTests
                       "link2>ab02_new.indd/図2|DestDoc=ab02_new|DestName=図2",
                       "link3>ab02_old.indd/図9"}, LinksIn("ab01_new.indd"))
 
-        Dim LogPath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop, Environment.SpecialFolderOption.Create), "HyperLink_Log.xls")
+        Dim LogPath = DesktopLog("HyperLink_Log.xls")
         File.Delete(LogPath)
         Form.ExcelButton.PerformClick()
         Assert.Equal("2" & vbTab & "ab01_new" & vbTab & "link2" & vbTab & "ab02_new" & vbTab & "図2", File.ReadAllLines(LogPath)(2))

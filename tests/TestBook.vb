@@ -65,6 +65,13 @@ Friend Module Jobs
     End Function
 
     ''' <summary>
+    ''' The log file of that name on the desktop, where ExportExcelFile saves it.
+    ''' </summary>
+    Public Function DesktopLog(ByVal FileName As String) As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FileName)
+    End Function
+
+    ''' <summary>
     ''' Each row of the grid as its cells' values joined by "|".
     ''' </summary>
     Public Function RowsOf(ByVal Grid As DataGridView) As IEnumerable(Of String)
