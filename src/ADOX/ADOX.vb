@@ -124,7 +124,7 @@ Public Interface Properties
     '//  Function:   _NewEnum
     '// 
     '//  Returns the new enumerator for the Collection.
-    <DispId(-4), TypeLibFunc(CType(1, Short))> _
+    <DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)> _
     Shadows Function GetEnumerator() As <MarshalAs(UnmanagedType.CustomMarshaler, MarshalType:="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")> IEnumerator
 
     '// *********************************************************************
@@ -202,7 +202,7 @@ Public Interface Procedures
     '//  Function:   _NewEnum
     '// 
     '//  Returns the new enumerator for the Collection.
-    <DispId(-4), TypeLibFunc(CType(1, Short))> _
+    <DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)> _
     Shadows Function GetEnumerator() As <MarshalAs(UnmanagedType.CustomMarshaler, MarshalType:="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")> IEnumerator
 
     '// *********************************************************************
@@ -303,7 +303,7 @@ Public Interface Keys
     '//  Function:   _NewEnum
     '// 
     '//  Returns the new enumerator for the Collection.
-    <DispId(-4), TypeLibFunc(CType(1, Short))> _
+    <DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)> _
     Shadows Function GetEnumerator() As <MarshalAs(UnmanagedType.CustomMarshaler, MarshalType:="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")> IEnumerator
 
     '// *********************************************************************
@@ -358,7 +358,7 @@ Public Interface Indexes
     '//  Function:   _NewEnum
     '// 
     '//  Returns the new enumerator for the Collection.
-    <DispId(-4), TypeLibFunc(CType(1, Short))> _
+    <DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)> _
     Shadows Function GetEnumerator() As <MarshalAs(UnmanagedType.CustomMarshaler, MarshalType:="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")> IEnumerator
 
     '// *********************************************************************
@@ -413,7 +413,7 @@ Public Interface Tables
     '//  Function:   _NewEnum
     '// 
     '//  Returns the new enumerator for the Collection.
-    <DispId(-4), TypeLibFunc(CType(1, Short))> _
+    <DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)> _
     Shadows Function GetEnumerator() As <MarshalAs(UnmanagedType.CustomMarshaler, MarshalType:="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")> IEnumerator
 
     '// *********************************************************************
@@ -453,7 +453,7 @@ End Interface
 ''' each call goes to that object. ClassInterface None means only the members of _Table and Table
 ''' are exposed.
 ''' </summary>
-<ComImport(), Guid("00000609-0000-0010-8000-00AA006D2EA4"), TypeLibType(CType(2, Short)), DefaultMember("Columns"), ClassInterface(ClassInterfaceType.None)> _
+<ComImport(), Guid("00000609-0000-0010-8000-00AA006D2EA4"), TypeLibType(TypeLibTypeFlags.FCanCreate), DefaultMember("Columns"), ClassInterface(ClassInterfaceType.None)> _
 Public Class TableClass
     Implements _Table, Table
 
@@ -540,7 +540,7 @@ End Class
 ''' Name has DispId 0 and is the default member, so a late-bound Key object used without a member
 ''' name yields its name.
 ''' </summary>
-<ComImport(), Guid("00000621-0000-0010-8000-00AA006D2EA4"), DefaultMember("Name"), ClassInterface(ClassInterfaceType.None), TypeLibType(CType(2, Short))> _
+<ComImport(), Guid("00000621-0000-0010-8000-00AA006D2EA4"), DefaultMember("Name"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate)> _
 Public Class KeyClass
     Implements _Key, Key
 

@@ -7,14 +7,14 @@ Imports System.Runtime.InteropServices
 Namespace Excel
 ''' <summary>
 ''' ComImport with InternalCall members means these empty bodies never run. The runtime forwards
-''' every call to the COM object with this Guid, so the bodies must stay empty. ClassInterface(0) is
-''' ClassInterfaceType.None: no class interface is generated, and members are reached through
+''' every call to the COM object with this Guid, so the bodies must stay empty. With
+''' ClassInterfaceType.None no class interface is generated, and members are reached through
 ''' _Global and Global. Each property's DispId must equal the one on its accessor and the one in the
 ''' type library. A wrong id calls a different member, with no compile-time error.
 ''' </summary>
 <ComImportAttribute()>
 <TypeLibTypeAttribute(CShort(27))>
-<ClassInterfaceAttribute(CShort(0))>
+<ClassInterfaceAttribute(ClassInterfaceType.None)>
 <GuidAttribute("00020812-0000-0000-C000-000000000046")>
 Public Class GlobalClass
 	Implements _Global
@@ -71,7 +71,7 @@ Public Class GlobalClass
 
 	<DispId(815)>
 	Public Overridable ReadOnly Property ActiveDialog As <MarshalAs(UnmanagedType.Interface)> DialogSheet Implements _Global.ActiveDialog
-		<MethodImpl(MethodImplOptions.InternalCall), DispId(815), TypeLibFunc(CShort(64))>
+		<MethodImpl(MethodImplOptions.InternalCall), DispId(815), TypeLibFunc(TypeLibFuncFlags.FHidden)>
 		Get
 		End Get
 	End Property
@@ -79,7 +79,7 @@ Public Class GlobalClass
 
 	<DispId(758)>
 	Public Overridable ReadOnly Property ActiveMenuBar As <MarshalAs(UnmanagedType.Interface)> MenuBar Implements _Global.ActiveMenuBar
-		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(CShort(64)), DispId(758)>
+		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(758)>
 		Get
 		End Get
 	End Property
@@ -126,7 +126,7 @@ Public Class GlobalClass
 	''' </summary>
 	<DispId(549)>
 	Public Overridable ReadOnly Property AddIns As <MarshalAs(UnmanagedType.Interface)> AddIns Implements _Global.AddIns
-		<MethodImpl(MethodImplOptions.InternalCall), DispId(549), TypeLibFunc(CShort(1024))>
+		<MethodImpl(MethodImplOptions.InternalCall), DispId(549), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)>
 		Get
 		End Get
 	End Property
@@ -176,7 +176,7 @@ Public Class GlobalClass
 	''' </summary>
 	<DispId(241)>
 	Public Overridable ReadOnly Property Columns As <MarshalAs(UnmanagedType.Interface)> Range Implements _Global.Columns
-		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(CShort(1024)), DispId(241)>
+		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable), DispId(241)>
 		Get
 		End Get
 	End Property
@@ -223,7 +223,7 @@ Public Class GlobalClass
 
 	<DispId(764)>
 	Public Overridable ReadOnly Property DialogSheets As <MarshalAs(UnmanagedType.Interface)> Sheets Implements _Global.DialogSheets
-		<MethodImpl(MethodImplOptions.InternalCall), DispId(764), TypeLibFunc(CShort(64))>
+		<MethodImpl(MethodImplOptions.InternalCall), DispId(764), TypeLibFunc(TypeLibFuncFlags.FHidden)>
 		Get
 		End Get
 	End Property
@@ -239,7 +239,7 @@ Public Class GlobalClass
 	''' LCIDConversion(1), so the current thread culture's locale id is passed right after Name on
 	''' every call.
 	''' </summary>
-	<MethodImpl(MethodImplOptions.InternalCall), DispId(-5), LCIDConversion(1), TypeLibFunc(CShort(1024))>
+	<MethodImpl(MethodImplOptions.InternalCall), DispId(-5), LCIDConversion(1), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)>
 	Public Overridable Function _Evaluate(<[In], MarshalAs(UnmanagedType.Struct)> ByVal Name As Object) As <MarshalAs(UnmanagedType.Struct)> Object Implements _Global._Evaluate
 	End Function
 	' M ExecuteExcel4Macro
@@ -290,14 +290,14 @@ Public Class GlobalClass
 	''' </summary>
 	<DispId(589)>
 	Public Overridable ReadOnly Property MenuBars As <MarshalAs(UnmanagedType.Interface)> MenuBars Implements _Global.MenuBars
-		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(CShort(64)), DispId(589)>
+		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(589)>
 		Get
 		End Get
 	End Property
 
 	<DispId(582)>
 	Public Overridable ReadOnly Property Modules As <MarshalAs(UnmanagedType.Interface)> Modules Implements _Global.Modules
-		<MethodImpl(MethodImplOptions.InternalCall), DispId(582), TypeLibFunc(CShort(64))>
+		<MethodImpl(MethodImplOptions.InternalCall), DispId(582), TypeLibFunc(TypeLibFuncFlags.FHidden)>
 		Get
 		End Get
 	End Property
@@ -311,7 +311,7 @@ Public Class GlobalClass
 
 	<DispId(258)>
 	Public Overridable ReadOnly Property Rows As <MarshalAs(UnmanagedType.Interface)> Range Implements _Global.Rows
-		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(CShort(1024)), DispId(258)>
+		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable), DispId(258)>
 		Get
 		End Get
 	End Property
@@ -359,7 +359,7 @@ Public Class GlobalClass
 	''' LCIDConversion, so only this entry passes the thread culture's locale id. TypeLibFunc(1024)
 	''' is set here and not on Run.
 	''' </summary>
-	<MethodImpl(MethodImplOptions.InternalCall), LCIDConversion(31), TypeLibFunc(CShort(1024)), DispId(806)>
+	<MethodImpl(MethodImplOptions.InternalCall), LCIDConversion(31), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable), DispId(806)>
 	Public Overridable Function _Run2(
 		<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Macro As Object,
 		<[In], [Optional], MarshalAs(UnmanagedType.Struct)> ByVal Arg1 As Object,
@@ -417,7 +417,7 @@ Public Class GlobalClass
 
 	<DispId(776)>
 	Public Overridable ReadOnly Property ShortcutMenus(<[In]> ByVal Index As Integer) As <MarshalAs(UnmanagedType.Interface)> Menu Implements _Global.ShortcutMenus
-		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(CShort(64)), DispId(776)>
+		<MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(776)>
 		Get
 		End Get
 	End Property
@@ -440,7 +440,7 @@ Public Class GlobalClass
 	''' </summary>
 	<DispId(552)>
 	Public Overridable ReadOnly Property Toolbars As <MarshalAs(UnmanagedType.Interface)> Toolbars Implements _Global.Toolbars
-		<MethodImpl(MethodImplOptions.InternalCall), DispId(552), TypeLibFunc(CShort(64))>
+		<MethodImpl(MethodImplOptions.InternalCall), DispId(552), TypeLibFunc(TypeLibFuncFlags.FHidden)>
 		Get
 		End Get
 	End Property

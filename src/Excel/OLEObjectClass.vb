@@ -171,13 +171,13 @@ Public Class OLEObjectClass
     <DispId(-2147417516)> _
     Public Overridable Property OnAction() As <MarshalAs(UnmanagedType.BStr)> String Implements _OLEObject.OnAction
         <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall)> _
-        <TypeLibFunc(CShort(64))> _
+        <TypeLibFunc(TypeLibFuncFlags.FHidden)> _
         <DispId(-2147417516)> _
         Get
         End Get
         <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall)> _
         <DispId(-2147417516)> _
-        <TypeLibFunc(CShort(64))> _
+        <TypeLibFunc(TypeLibFuncFlags.FHidden)> _
         Set(<[In](), MarshalAs(UnmanagedType.BStr)> ByVal RHS As String)
         End Set
     End Property

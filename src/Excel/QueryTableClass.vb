@@ -5,7 +5,7 @@ Imports System.Runtime.CompilerServices
 Imports System.Runtime.InteropServices
 
 Namespace Excel
-<ComImport(), TypeLibType(CShort(2)), ClassInterface(CShort(0)), ComSourceInterfaces("Excel.RefreshEvents" & vbNullChar), Guid("59191DA1-EA47-11CE-A51F-00AA0061507F")> Partial Public Class QueryTableClass
+<ComImport(), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("Excel.RefreshEvents" & vbNullChar), Guid("59191DA1-EA47-11CE-A51F-00AA0061507F")> Partial Public Class QueryTableClass
     Implements _QueryTable
     Implements QueryTable
     Implements Excel.RefreshEvents_Event
@@ -74,9 +74,9 @@ Namespace Excel
     ''' bindable and callable. Sql and TablesOnlyFromHTML carry the same flag.
     ''' </summary>
     <DispId(695)> Public Overridable Property HasAutoFormat() As Boolean Implements _QueryTable.HasAutoFormat
-        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(695), TypeLibFunc(CShort(64))> Get
+        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(695), TypeLibFunc(TypeLibFuncFlags.FHidden)> Get
         End Get
-        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(695), TypeLibFunc(CShort(64))> Set(<[In]()> ByVal pbHasAutoFormat As Boolean)
+        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(695), TypeLibFunc(TypeLibFuncFlags.FHidden)> Set(<[In]()> ByVal pbHasAutoFormat As Boolean)
         End Set
     End Property
     <DispId(1479)> Public Overridable Property RefreshOnFileOpen() As Boolean Implements _QueryTable.RefreshOnFileOpen
@@ -147,9 +147,9 @@ Namespace Excel
     ''' Hidden like HasAutoFormat, and passed as a VARIANT like Connection.
     ''' </summary>
     <DispId(1480)> Public Overridable Property Sql() As <MarshalAs(UnmanagedType.Struct)> Object Implements _QueryTable.Sql
-        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1480), TypeLibFunc(CShort(64))> Get
+        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1480), TypeLibFunc(TypeLibFuncFlags.FHidden)> Get
         End Get
-        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1480), TypeLibFunc(CShort(64))> Set(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal pvarSql As Object)
+        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1480), TypeLibFunc(TypeLibFuncFlags.FHidden)> Set(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal pvarSql As Object)
         End Set
     End Property
     ''' <summary>
@@ -204,9 +204,9 @@ Namespace Excel
     ''' the getter and the setter, but that has no effect.
     ''' </summary>
     <DispId(1594)> Public Overridable Property TablesOnlyFromHTML() As Boolean Implements _QueryTable.TablesOnlyFromHTML
-        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), TypeLibFunc(CShort(64)), DispId(1594)> Get
+        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(1594)> Get
         End Get
-        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1594), TypeLibFunc(CShort(64))> Set(<[In]()> ByVal pvarTablesOnlyFromHTML As Boolean)
+        <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall), DispId(1594), TypeLibFunc(TypeLibFuncFlags.FHidden)> Set(<[In]()> ByVal pvarTablesOnlyFromHTML As Boolean)
         End Set
     End Property
     <DispId(1595)> Public Overridable Property EnableEditing() As Boolean Implements _QueryTable.EnableEditing
