@@ -3,6 +3,7 @@ Public Class ExcelExportTests
     <Theory>
     <InlineData("相互参照", "相互参照_Log.xls")>
     <InlineData("ハイパーリンク修正結果", "HyperLink_Log.xls")>
+    <InlineData("リンク復元", "HyperLink_Log.xls")>
     Public Sub ExportExcelFile_WritesTheGridToTheLogOnTheDesktop(ByVal Title As String, ByVal FileName As String)
         Dim LogPath = DesktopLog(FileName)
         File.Delete(LogPath)

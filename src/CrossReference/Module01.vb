@@ -798,7 +798,7 @@ Module Module01
         xlApp = New Excel.Application()
 
         'DataViewFormのtextで通常処理とハイパーリンク処理に入ったか分ける
-        If DataViewForm.Text = "ハイパーリンク修正結果" Then
+        If DataViewForm.Text = "ハイパーリンク修正結果" Or DataViewForm.Text = "リンク復元" Then
             Filenamekind = "HyperLink_Log"
         Else
             Filenamekind = "相互参照_Log"
